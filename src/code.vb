@@ -60,7 +60,7 @@ Public Module code
 
     Public Sub ProcessBMPs()
         ' The count becomes the last line index for the loop below, so 5 listed files run 0 To 4;
-        ' calling this twice would lower it again.
+        ' it is given back once the loop ends.
         MMCOUNT -= 1
         ' Convert.ToInt32 throws on non-numeric text.
         R = Convert.ToInt32(main.txR.Text)
@@ -79,12 +79,13 @@ Public Module code
             main.tsBar2.Value = MMPROGR2
             main.Refresh()
         Next
+        MMCOUNT += 1
     End Sub
 
     Private Sub ClearAlpha(ByVal xFile As String)
         Dim MMIMG As Bitmap = New Bitmap(xFile)
         Dim MMOUT As Bitmap = New Bitmap(MMIMG.Width, MMIMG.Height)
-        MMOUT.SetResolution(MMIMG.HorizontalResolution, MMIMG.VerticalResolution)
+        If (MMIMG.HorizontalResolution > 0) Then MMOUT.SetResolution(MMIMG.HorizontalResolution, MMIMG.VerticalResolution)
         Dim oGfx As Graphics = Graphics.FromImage(MMOUT)
         BMPA = New Bitmap(MMIMG.Width, MMIMG.Height)
         BMPB = New Bitmap(MMIMG.Width, MMIMG.Height)

@@ -42,9 +42,9 @@ Public Class main
         FBSelect.SelectedPath = txFolder.Text
         FBSelect.ShowDialog()
 
-        ' Trimming and then appending keeps exactly one trailing backslash, so "C:\" stays three
-        ' characters for the root check.
-        txFolder.Text = FBSelect.SelectedPath.TrimEnd("\"c) + "\"
+        ' Trimming and then appending keeps exactly one trailing separator of the platform's own, so
+        ' "C:\" stays three characters for the root check.
+        txFolder.Text = FBSelect.SelectedPath.TrimEnd(IO.Path.DirectorySeparatorChar) + IO.Path.DirectorySeparatorChar
     End Sub
 
     Private Sub LockUI()
