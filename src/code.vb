@@ -95,7 +95,10 @@ Public Module code
         ' source file had.
         oGfx.DrawImage(MMIMG, New Point(0, 0))
         GRXA.DrawImage(MMIMG, New Point(0, 0))
+        ' The previous file's preview is released once it is no longer shown.
+        Dim MMOLD As Image = main.PictureBox1.BackgroundImage
         main.PictureBox1.BackgroundImage = BMPA
+        If (MMOLD IsNot Nothing) Then MMOLD.Dispose()
         ' Lets the "before" preview paint before the long pixel loop.
         Application.DoEvents()
         ' Disposing here releases the source file before the slow pixel loop.
@@ -133,10 +136,14 @@ Public Module code
             main.Text = "TransparentPNG " & MMPROGR2.ToString("000") & "%"
         Next
         GRXB.DrawImage(MMOUT, New Point(0, 0))
+        MMOLD = main.PictureBox2.BackgroundImage
         main.PictureBox2.BackgroundImage = BMPB
-        MMOUT.Save(xFile.Replace(".bmp", ".png"), Imaging.ImageFormat.Png)
+        If (MMOLD IsNot Nothing) Then MMOLD.Dispose()
+        MMOUT.Save(Path.ChangeExtension(xFile, ".png"), Imaging.ImageFormat.Png)
         MMOUT.Dispose()
         oGfx.Dispose()
+        GRXA.Dispose()
+        GRXB.Dispose()
     End Sub
 
     Public Function EXECEXE(ByVal xFileName As String, Optional ByVal xParams As String = "", Optional ByVal xWait As Boolean = True, Optional ByVal xWindowStyle As ProcessWindowStyle = ProcessWindowStyle.Normal, Optional ByVal xPickupFromFailure As Boolean = False) As Process

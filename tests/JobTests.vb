@@ -60,13 +60,16 @@ Public Class JobTests
 
     <Fact>
     Public Sub ConvertClearsWhiteAndMagenta()
-        Dim dir As String = Folder("a.bmp", "b.bmp")
+        Dim dir As String = Folder("a.bmp", "b.bmp", IO.Path.Combine("old.bmp", "c.bmp"))
         Form.txFolder.Text = dir
         Click(Form.tsList)
         Click(Form.tsProcess)
         Assert.Equal({0, 0, 255, 255}, Alphas(dir & "a.png"))
         Assert.Equal({0, 0, 255, 255}, Alphas(dir & "b.png"))
-        Assert.Equal("2 Bitmaps converted to PNG format.", Form.tsProgress.Text)
+        ' Only the extension changes, not a folder name, and the bitmap stays beside its PNG.
+        Assert.Equal({0, 0, 255, 255}, Alphas(dir & IO.Path.Combine("old.bmp", "c.png")))
+        Assert.True(IO.File.Exists(dir & IO.Path.Combine("old.bmp", "c.bmp")))
+        Assert.Equal("3 Bitmaps converted to PNG format.", Form.tsProgress.Text)
     End Sub
 
     <Fact>
@@ -76,9 +79,12 @@ Public Class JobTests
         Form.CheckBox1.Checked = False
         Click(Form.tsList)
         Click(Form.tsProcess)
+        Dim preview As Image = Form.PictureBox1.BackgroundImage
         IO.File.Delete(dir & "a.png")
         IO.File.Delete(dir & "b.png")
         Click(Form.tsProcess)
+        ' A preview that is no longer shown has been released.
+        Assert.Throws(Of ArgumentException)(Function() preview.Width)
         Assert.Equal({0, 255, 255, 255}, Alphas(dir & "a.png"))
         Assert.Equal({0, 255, 255, 255}, Alphas(dir & "b.png"))
         Assert.Equal("2 Bitmaps converted to PNG format.", Form.tsProgress.Text)
