@@ -6,8 +6,8 @@ Public Module code
     ' MODULE : CONSTANTS
     ' -----------------------------------------------------------------------------
     Public Const CONST_NULL As String = ""
-    Public CONST_KTAB As String = Convert.ToChar(9)
-    Public CONST_CRLF As String = Convert.ToChar(13) & Convert.ToChar(10)
+    Public CONST_KTAB As String = vbTab
+    Public CONST_CRLF As String = vbCrLf
     Public CONST_SIGN As String = My.Application.Info.ProductName & " - "
 
     ' -----------------------------------------------------------------------------
